@@ -147,8 +147,8 @@ Namespace DevExpress.XtraReports.UI
     Public Class XRRichText
         Inherits XRControl
 
-        ' A control word with its number, a hexadecimal character, an escaped symbol, a brace, a line
-        ' end (which RTF ignores), or a plain character.
+        ' A control word with its number, a hexadecimal character, an escaped symbol, a line end (which
+        ' RTF ignores), or any other character, braces among them.
         Private Shared ReadOnly Tokens As New Regex("\\([a-z]+)(-?\d+)? ?|\\'([0-9a-f]{2})|\\(.)|[\r\n]|(.)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
         ' Groups that hold no text: tables, style sheets, document information, and optional ones.
         Private Shared ReadOnly Hidden As String() = {"fonttbl", "colortbl", "stylesheet", "info", "*"}
@@ -178,8 +178,10 @@ Namespace DevExpress.XtraReports.UI
                     text.Append(vbTab)
                 ElseIf token.Groups(3).Success Then
                     text.Append(ChrW(Convert.ToInt32(token.Groups(3).Value, 16)))
-                ElseIf "\{}".Contains(token.Groups(4).Value) OrElse token.Groups(5).Success Then
-                    text.Append(token.Groups(4).Value & token.Groups(5).Value)
+                ElseIf token.Groups(4).Success AndAlso "\{}".Contains(token.Groups(4).Value) Then
+                    text.Append(token.Groups(4).Value)
+                ElseIf token.Groups(5).Success Then
+                    text.Append(token.Groups(5).Value)
                 End If
             Next
             Dim plain As String = text.ToString().TrimEnd()
