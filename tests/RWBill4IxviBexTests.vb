@@ -24,6 +24,17 @@ Public Class RWBill4IxviBexTests
         New String() {"2", "P02", "Salt", "", "PKT", "10"},
         New String() {"3", "P03", "Dal", "2", "KG", "10"}}
 
+    ' Prints the items under a culture whose decimal separator is a comma.
+    Private Shared Function PrintUnderCommaCulture() As String()
+        Dim previous As System.Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("de-DE")
+        Try
+            Return Print(New RWBill4IxviBex(), Items)
+        Finally
+            System.Threading.Thread.CurrentThread.CurrentCulture = previous
+        End Try
+    End Function
+
     ' The footer's cell that follows the given caption.
     Private Shared Function FooterValue(ByVal lines As String(), ByVal caption As String) As String
         Dim footer As String() = lines.Single(Function(line) line.StartsWith("Total Items :")).Split(vbTab(0))
@@ -45,6 +56,7 @@ Public Class RWBill4IxviBexTests
         Assert.Contains(String.Join(vbTab, "1", "P01", "Rice", "3", "KG", "12.5", "37.50"), lines)
         Assert.Contains(String.Join(vbTab, "2", "P02", "Salt", "", "PKT", "10", ""), lines)
         Assert.Contains(String.Join(vbTab, "3", "P03", "Dal", "2", "KG", "10", "20.00"), lines)
+        Assert.Contains(String.Join(vbTab, "2", "P02", "Salt", "", "PKT", "10", ""), PrintUnderCommaCulture())
     End Sub
 
     <Fact>
@@ -55,6 +67,7 @@ Public Class RWBill4IxviBexTests
     <Fact>
     Public Sub FooterTotalAmountSumsThePrintedAmounts()
         Assert.Equal("57.50", FooterValue(Print(New RWBill4IxviBex(), Items), "Total Amount :"))
+        Assert.Equal("57,50", FooterValue(PrintUnderCommaCulture(), "Total Amount :"))
     End Sub
 
     <Fact>
