@@ -31,7 +31,7 @@ Public Class RWBill4IxviBex
         Try
             ' The amount is recomputed from the printed quantity and rate texts, so 3 × 12.5
             ' prints "37.50". A zero product prints blank and adds nothing to the total.
-            cellAmount.Text = IIf(Format((Val(cellQty.Text) * Val(cellRate.Text)), "FIXED") = Format(0, "FIXED"), "", Format((Val(cellQty.Text) * Val(cellRate.Text)), "FIXED"))
+            cellAmount.Text = IIf(Format(Val(cellQty.Text) * Val(cellRate.Text), "FIXED") = Format(0, "FIXED"), "", Format(Val(cellQty.Text) * Val(cellRate.Text), "FIXED"))
             If cellAmount.Text <> "" Then Amount += CDbl(cellAmount.Text)
         Catch ex As Exception
         End Try
